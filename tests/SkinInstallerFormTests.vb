@@ -1,0 +1,97 @@
+Imports System.IO
+Imports System.Reflection
+Imports Skin_Installer
+Imports Xunit
+
+''' <summary>
+''' Opens the form the way the program's start does, through My.Application's OnCreateMainForm.
+''' </summary>
+Friend Class StartProbe
+    Inherits Skin_Installer.My.MyApplication
+
+    Friend Function CreateMainForm() As SkinInstallerForm
+        OnCreateMainForm()
+        Dim form = CType(MainForm, SkinInstallerForm)
+        form.Show()
+        Return form
+    End Function
+End Class
+
+Public Class SkinInstallerFormTests
+    Private Shared Function NewFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ' Skin is set only by the Browse button's modal dialog, so the tests set it as that button does.
+    Private Shared Function NewSkin(ByVal form As SkinInstallerForm) As Byte()
+        Dim skinFile = Path.Combine(NewFolder(), "skin.mdl")
+        Dim bytes = New Byte() {1, 2, 3, 4}
+        File.WriteAllBytes(skinFile, bytes)
+        GetType(SkinInstallerForm).GetField("Skin", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, skinFile)
+        Return bytes
+    End Function
+
+    <Fact>
+    Public Sub Start_OpensTheFormWithItsTextsAndImages()
+        Using form = New StartProbe().CreateMainForm()
+            Assert.False(String.IsNullOrEmpty(form.lblIntro.Text))
+            Assert.False(String.IsNullOrEmpty(form.lblStepOneText2.Text))
+            Assert.False(String.IsNullOrEmpty(form.lblStepTwoText.Text))
+            Assert.NotNull(form.Logo.Image)
+            Assert.NotNull(form.BackgroundImage)
+            Assert.NotNull(form.InstallSkinButton.BackgroundImage)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CreateModelsFolder_AddsModelsToTheLastPickedFolder_AndTitleShowsThePreviousOne()
+        Using form = New StartProbe().CreateMainForm()
+            Dim first = NewFolder()
+            form.ModelFolderDialog.SelectedPath = first
+            form.CreateModelsFolder.PerformClick()
+            Assert.Equal(first & "\models", form.ModelFolderText.Text)
+
+            form.ModelFolderDialog.SelectedPath = NewFolder()
+            form.CreateModelsFolder.PerformClick()
+            Assert.Equal(first & "\models", form.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InstallSkin_CopiesTheSkinUnderTheWeaponOrPlayerFileName()
+        Using form = New StartProbe().CreateMainForm()
+            Dim bytes = NewSkin(form)
+            Dim folder = NewFolder()
+            form.ModelFolderText.Text = folder
+            form.WeaponName.SelectedItem = "AK-47"
+            form.View.SelectedItem = "W - World"
+            form.InstallSkinButton.PerformClick()
+            Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, "w_ak47.mdl")))
+
+            form.WeaponName.SelectedItem = "GIGN"
+            form.View.SelectedItem = "PLAYER MODEL"
+            form.InstallSkinButton.PerformClick()
+            Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, "player", "gign", "gign.mdl")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InstallSkin_WithNothingSelected_UsesThePreviousInstallsWeaponAndView()
+        Using form = New StartProbe().CreateMainForm()
+            Dim bytes = NewSkin(form)
+            form.ModelFolderText.Text = NewFolder()
+            form.WeaponName.SelectedItem = "AWP"
+            form.View.SelectedItem = "V - First Person View"
+            form.InstallSkinButton.PerformClick()
+
+            Dim folder = NewFolder()
+            form.WeaponName.ClearSelected()
+            form.View.ClearSelected()
+            form.ModelFolderText.Text = folder
+            form.InstallSkinButton.PerformClick()
+            Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, "v_awp.mdl")))
+        End Using
+    End Sub
+End Class
