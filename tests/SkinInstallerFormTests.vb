@@ -33,6 +33,13 @@ Public Class SkinInstallerFormTests
         Return bytes
     End Function
 
+    Private Shared Sub Install(ByVal form As SkinInstallerForm, ByVal folder As String, ByVal weapon As String, ByVal view As String)
+        form.ModelFolderText.Text = folder
+        form.WeaponName.SelectedItem = weapon
+        form.View.SelectedItem = view
+        form.InstallSkinButton.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub Start_OpensTheFormWithItsTextsAndImages()
         Using form = New StartProbe().CreateMainForm()
@@ -64,15 +71,10 @@ Public Class SkinInstallerFormTests
         Using form = New StartProbe().CreateMainForm()
             Dim bytes = NewSkin(form)
             Dim folder = NewFolder()
-            form.ModelFolderText.Text = folder
-            form.WeaponName.SelectedItem = "AK-47"
-            form.View.SelectedItem = "W - World"
-            form.InstallSkinButton.PerformClick()
+            Install(form, folder, "AK-47", "W - World")
             Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, "w_ak47.mdl")))
 
-            form.WeaponName.SelectedItem = "GIGN"
-            form.View.SelectedItem = "PLAYER MODEL"
-            form.InstallSkinButton.PerformClick()
+            Install(form, folder, "GIGN", "PLAYER MODEL")
             Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, "player", "gign", "gign.mdl")))
         End Using
     End Sub
@@ -81,10 +83,7 @@ Public Class SkinInstallerFormTests
     Public Sub InstallSkin_WithNothingSelected_UsesThePreviousInstallsWeaponAndView()
         Using form = New StartProbe().CreateMainForm()
             Dim bytes = NewSkin(form)
-            form.ModelFolderText.Text = NewFolder()
-            form.WeaponName.SelectedItem = "AWP"
-            form.View.SelectedItem = "V - First Person View"
-            form.InstallSkinButton.PerformClick()
+            Install(form, NewFolder(), "AWP", "V - First Person View")
 
             Dim folder = NewFolder()
             form.WeaponName.ClearSelected()
