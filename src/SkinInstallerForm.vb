@@ -1,7 +1,7 @@
 Public Class SkinInstallerForm
     ''' <summary>
     ''' These values outlive a click. Weapon and WeaponView change only when a list item matches, so
-    ''' with nothing selected the last install's value, or Nothing at first, is used again.
+    ''' the install asks for a weapon and a view to be selected before it uses them.
     ''' </summary>
     Dim ModelFolder As String
     Dim Skin As String
@@ -20,9 +20,7 @@ Public Class SkinInstallerForm
 
 
     Private Sub ModelFolderText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModelFolderText.TextChanged
-        ' Setting the box at the caller fires this before ModelFolder is updated, so the title
-        ' shows the previous folder.
-        Me.Text = ModelFolder
+        Me.Text = ModelFolderText.Text
     End Sub
 
     Private Sub ModelFolderBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModelFolderBrowse.Click
@@ -60,6 +58,10 @@ Public Class SkinInstallerForm
     Private Sub InstallSkinButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstallSkinButton.Click
         'Link The Final Path Variables
         ModelFolder = ModelFolderText.Text
+        If Not IO.File.Exists(Skin) OrElse ModelFolder = "" OrElse WeaponName.SelectedItem Is Nothing OrElse View.SelectedItem Is Nothing Then
+            MsgBox("Please choose your model folder, your skin, a weapon or player and a view first.")
+            Exit Sub
+        End If
         'Link The WeaponName ListBox and add the Extension
         If WeaponName.SelectedItem = "Glock" Then Weapon = "glock18.mdl"
         If WeaponName.SelectedItem = "USP" Then Weapon = "usp.mdl"

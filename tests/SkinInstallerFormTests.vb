@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Windows.Forms
 Imports Skin_Installer
 Imports Xunit
 
@@ -40,6 +41,22 @@ Public Class SkinInstallerFormTests
         form.InstallSkinButton.PerformClick()
     End Sub
 
+    ' Clicks the button and closes the message box that the click opens; tells whether one opened.
+    Private Shared Function ClickClosingMessageBox(ByVal button As Button) As Boolean
+        Dim shown = False
+        Using timer = New Timer() With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
+                                           shown = True
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
+        Return shown
+    End Function
+
     <Fact>
     Public Sub Start_OpensTheFormWithItsTextsAndImages()
         Using form = New StartProbe().CreateMainForm()
@@ -53,15 +70,13 @@ Public Class SkinInstallerFormTests
     End Sub
 
     <Fact>
-    Public Sub CreateModelsFolder_AddsModelsToTheLastPickedFolder_AndTitleShowsThePreviousOne()
+    Public Sub CreateModelsFolder_AddsModelsToTheLastPickedFolder_AndTitleShowsIt()
         Using form = New StartProbe().CreateMainForm()
             Dim first = NewFolder()
             form.ModelFolderDialog.SelectedPath = first
             form.CreateModelsFolder.PerformClick()
             Assert.Equal(first & "\models", form.ModelFolderText.Text)
 
-            form.ModelFolderDialog.SelectedPath = NewFolder()
-            form.CreateModelsFolder.PerformClick()
             Assert.Equal(first & "\models", form.Text)
         End Using
     End Sub
@@ -80,17 +95,28 @@ Public Class SkinInstallerFormTests
     End Sub
 
     <Fact>
-    Public Sub InstallSkin_WithNothingSelected_UsesThePreviousInstallsWeaponAndView()
+    Public Sub InstallSkin_WithoutSkinWeaponViewOrFolder_CopiesNothingAndSaysSo()
         Using form = New StartProbe().CreateMainForm()
-            Dim bytes = NewSkin(form)
-            Install(form, NewFolder(), "AWP", "V - First Person View")
-
             Dim folder = NewFolder()
+            form.ModelFolderText.Text = folder
+            form.WeaponName.SelectedItem = "AWP"
+            form.View.SelectedItem = "V - First Person View"
+            Assert.True(ClickClosingMessageBox(form.InstallSkinButton))
+            Assert.Empty(Directory.GetFileSystemEntries(folder))
+
+            NewSkin(form)
+            form.InstallSkinButton.PerformClick()
+            folder = NewFolder()
+            form.ModelFolderText.Text = folder
             form.WeaponName.ClearSelected()
             form.View.ClearSelected()
-            form.ModelFolderText.Text = folder
-            form.InstallSkinButton.PerformClick()
-            Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, "v_awp.mdl")))
+            Assert.True(ClickClosingMessageBox(form.InstallSkinButton))
+            Assert.Empty(Directory.GetFileSystemEntries(folder))
+
+            form.ModelFolderText.Text = ""
+            form.WeaponName.SelectedItem = "M249"
+            form.View.SelectedItem = "P - Player"
+            Assert.True(ClickClosingMessageBox(form.InstallSkinButton))
         End Using
     End Sub
 End Class
