@@ -34,10 +34,14 @@ Public Class SkinInstallerFormTests
         Return bytes
     End Function
 
-    Private Shared Sub Install(ByVal form As SkinInstallerForm, ByVal folder As String, ByVal weapon As String, ByVal view As String)
+    Private Shared Sub Choose(ByVal form As SkinInstallerForm, ByVal folder As String, ByVal weapon As String, ByVal view As String)
         form.ModelFolderText.Text = folder
         form.WeaponName.SelectedItem = weapon
         form.View.SelectedItem = view
+    End Sub
+
+    Private Shared Sub Install(ByVal form As SkinInstallerForm, ByVal folder As String, ByVal weapon As String, ByVal view As String)
+        Choose(form, folder, weapon, view)
         form.InstallSkinButton.PerformClick()
     End Sub
 
@@ -76,7 +80,6 @@ Public Class SkinInstallerFormTests
             form.ModelFolderDialog.SelectedPath = first
             form.CreateModelsFolder.PerformClick()
             Assert.Equal(first & "\models", form.ModelFolderText.Text)
-
             Assert.Equal(first & "\models", form.Text)
         End Using
     End Sub
@@ -98,9 +101,7 @@ Public Class SkinInstallerFormTests
     Public Sub InstallSkin_WithoutSkinWeaponViewOrFolder_CopiesNothingAndSaysSo()
         Using form = New StartProbe().CreateMainForm()
             Dim folder = NewFolder()
-            form.ModelFolderText.Text = folder
-            form.WeaponName.SelectedItem = "AWP"
-            form.View.SelectedItem = "V - First Person View"
+            Choose(form, folder, "AWP", "V - First Person View")
             Assert.True(ClickClosingMessageBox(form.InstallSkinButton))
             Assert.Empty(Directory.GetFileSystemEntries(folder))
 
@@ -113,9 +114,7 @@ Public Class SkinInstallerFormTests
             Assert.True(ClickClosingMessageBox(form.InstallSkinButton))
             Assert.Empty(Directory.GetFileSystemEntries(folder))
 
-            form.ModelFolderText.Text = ""
-            form.WeaponName.SelectedItem = "M249"
-            form.View.SelectedItem = "P - Player"
+            Choose(form, "", "M249", "P - Player")
             Assert.True(ClickClosingMessageBox(form.InstallSkinButton))
         End Using
     End Sub
