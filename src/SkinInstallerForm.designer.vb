@@ -43,7 +43,7 @@ Partial Class SkinInstallerForm
         Me.View = New System.Windows.Forms.ListBox
         Me.lblWeaponName = New System.Windows.Forms.Label
         Me.lblWeaponView = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.QuitButton = New System.Windows.Forms.Button
         Me.BottomPicture = New System.Windows.Forms.PictureBox
         Me.HelpButton = New System.Windows.Forms.Button
         Me.Logo = New System.Windows.Forms.PictureBox
@@ -307,20 +307,20 @@ Partial Class SkinInstallerForm
         Me.lblWeaponView.TabIndex = 30
         Me.lblWeaponView.Text = "Weapon View"
         '
-        'Button1
+        'QuitButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.Transparent
-        Me.Button1.BackgroundImage = CType(resources.GetObject("Button1.BackgroundImage"), System.Drawing.Image)
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
-        Me.Button1.Location = New System.Drawing.Point(153, 617)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(227, 20)
-        Me.Button1.TabIndex = 31
-        Me.Button1.Text = "Quit"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.QuitButton.BackColor = System.Drawing.Color.Transparent
+        Me.QuitButton.BackgroundImage = CType(resources.GetObject("QuitButton.BackgroundImage"), System.Drawing.Image)
+        Me.QuitButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.QuitButton.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.QuitButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.QuitButton.Image = CType(resources.GetObject("QuitButton.Image"), System.Drawing.Image)
+        Me.QuitButton.Location = New System.Drawing.Point(153, 617)
+        Me.QuitButton.Name = "QuitButton"
+        Me.QuitButton.Size = New System.Drawing.Size(227, 20)
+        Me.QuitButton.TabIndex = 31
+        Me.QuitButton.Text = "Quit"
+        Me.QuitButton.UseVisualStyleBackColor = False
         '
         'BottomPicture
         '
@@ -385,7 +385,7 @@ Partial Class SkinInstallerForm
         Me.ClientSize = New System.Drawing.Size(392, 655)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.HelpButton)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.QuitButton)
         Me.Controls.Add(Me.lblWeaponView)
         Me.Controls.Add(Me.lblWeaponName)
         Me.Controls.Add(Me.View)
@@ -445,7 +445,7 @@ Partial Class SkinInstallerForm
     Friend WithEvents View As System.Windows.Forms.ListBox
     Friend WithEvents lblWeaponName As System.Windows.Forms.Label
     Friend WithEvents lblWeaponView As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents QuitButton As System.Windows.Forms.Button
     Friend WithEvents HelpButton As System.Windows.Forms.Button
     Friend WithEvents Logo As System.Windows.Forms.PictureBox
     Friend WithEvents Label2 As System.Windows.Forms.Label

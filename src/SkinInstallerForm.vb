@@ -118,7 +118,7 @@ Public Class SkinInstallerForm
     ''' <summary>
     ''' End stops the process at once, so no form closing events run.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub QuitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitButton.Click
         MsgBox("Skin Installer Beta 2.0B by CybeTec" & vbCrLf & "Copyright 2006 CybeTec")
         End
     End Sub
