@@ -111,7 +111,7 @@ Public Class SkinInstallerForm
         My.Computer.FileSystem.CopyFile(Skin, ModelFolder + "\" + WeaponView + Weapon, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeaponName.SelectedIndexChanged
+    Private Sub WeaponName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeaponName.SelectedIndexChanged
 
     End Sub
 
@@ -136,7 +136,7 @@ Public Class SkinInstallerForm
 
     End Sub
 
-    Private Sub SkinInstall1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblStepTwo.Click
+    Private Sub lblStepTwo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblStepTwo.Click
 
     End Sub
 
