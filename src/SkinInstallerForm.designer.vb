@@ -47,7 +47,7 @@ Partial Class SkinInstallerForm
         Me.BottomPicture = New System.Windows.Forms.PictureBox
         Me.HelpButton = New System.Windows.Forms.Button
         Me.Logo = New System.Windows.Forms.PictureBox
-        Me.Label2 = New System.Windows.Forms.Label
+        Me.lblPlayerModelNote = New System.Windows.Forms.Label
         CType(Me.BottomPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Logo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -365,16 +365,16 @@ Partial Class SkinInstallerForm
         Me.Logo.TabIndex = 0
         Me.Logo.TabStop = False
         '
-        'Label2
+        'lblPlayerModelNote
         '
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.ForeColor = System.Drawing.SystemColors.ActiveCaption
-        Me.Label2.Location = New System.Drawing.Point(268, 466)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(107, 70)
-        Me.Label2.TabIndex = 33
-        Me.Label2.Text = "* If installing a player model, ex. the ct characters. Then choose PLAYER MODEL f" & _
+        Me.lblPlayerModelNote.BackColor = System.Drawing.Color.Transparent
+        Me.lblPlayerModelNote.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPlayerModelNote.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.lblPlayerModelNote.Location = New System.Drawing.Point(268, 466)
+        Me.lblPlayerModelNote.Name = "lblPlayerModelNote"
+        Me.lblPlayerModelNote.Size = New System.Drawing.Size(107, 70)
+        Me.lblPlayerModelNote.TabIndex = 33
+        Me.lblPlayerModelNote.Text = "* If installing a player model, ex. the ct characters. Then choose PLAYER MODEL f" & _
             "or the view"
         '
         'SkinInstallerForm
@@ -383,7 +383,7 @@ Partial Class SkinInstallerForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = My.Resources.Resources.background
         Me.ClientSize = New System.Drawing.Size(392, 655)
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.lblPlayerModelNote)
         Me.Controls.Add(Me.HelpButton)
         Me.Controls.Add(Me.QuitButton)
         Me.Controls.Add(Me.lblWeaponView)
@@ -448,6 +448,6 @@ Partial Class SkinInstallerForm
     Friend WithEvents QuitButton As System.Windows.Forms.Button
     Friend WithEvents HelpButton As System.Windows.Forms.Button
     Friend WithEvents Logo As System.Windows.Forms.PictureBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblPlayerModelNote As System.Windows.Forms.Label
 
 End Class
