@@ -21,7 +21,7 @@ Partial Class SkinInstallerForm
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SkinInstallerForm))
         Me.lblIntro = New System.Windows.Forms.Label
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.lblIntroSeparator = New System.Windows.Forms.Label
         Me.ModelFolderBrowse = New System.Windows.Forms.Button
         Me.ModelFolderText = New System.Windows.Forms.TextBox
         Me.CreateModelsFolder = New System.Windows.Forms.Button
@@ -29,13 +29,13 @@ Partial Class SkinInstallerForm
         Me.lblModelFolderExample = New System.Windows.Forms.Label
         Me.lblStepOneText1 = New System.Windows.Forms.Label
         Me.lblStepOne = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
+        Me.lblStepOneSeparator = New System.Windows.Forms.Label
         Me.SkinBrowse = New System.Windows.Forms.Button
         Me.SkinLocation = New System.Windows.Forms.TextBox
         Me.lblLocationSkin = New System.Windows.Forms.Label
         Me.lblStepTwoText = New System.Windows.Forms.Label
         Me.lblStepTwo = New System.Windows.Forms.Label
-        Me.Label6 = New System.Windows.Forms.Label
+        Me.lblStepTwoSeparator = New System.Windows.Forms.Label
         Me.ModelFolderDialog = New System.Windows.Forms.FolderBrowserDialog
         Me.SkinDialog = New System.Windows.Forms.OpenFileDialog
         Me.InstallSkinButton = New System.Windows.Forms.Button
@@ -63,16 +63,16 @@ Partial Class SkinInstallerForm
         Me.lblIntro.TabIndex = 1
         Me.lblIntro.Text = resources.GetString("lblIntro.Text")
         '
-        'Label1
+        'lblIntroSeparator
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label1.Location = New System.Drawing.Point(7, 110)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(373, 13)
-        Me.Label1.TabIndex = 3
-        Me.Label1.Text = "--------------------------------------------------------------------------------------------------------------------------"
+        Me.lblIntroSeparator.AutoSize = True
+        Me.lblIntroSeparator.BackColor = System.Drawing.Color.Transparent
+        Me.lblIntroSeparator.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblIntroSeparator.Location = New System.Drawing.Point(7, 110)
+        Me.lblIntroSeparator.Name = "lblIntroSeparator"
+        Me.lblIntroSeparator.Size = New System.Drawing.Size(373, 13)
+        Me.lblIntroSeparator.TabIndex = 3
+        Me.lblIntroSeparator.Text = "--------------------------------------------------------------------------------------------------------------------------"
         '
         'ModelFolderBrowse
         '
@@ -158,16 +158,16 @@ Partial Class SkinInstallerForm
         Me.lblStepOne.TabIndex = 12
         Me.lblStepOne.Text = "Step One >>"
         '
-        'Label3
+        'lblStepOneSeparator
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label3.Location = New System.Drawing.Point(7, 302)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(373, 13)
-        Me.Label3.TabIndex = 19
-        Me.Label3.Text = "--------------------------------------------------------------------------------------------------------------------------"
+        Me.lblStepOneSeparator.AutoSize = True
+        Me.lblStepOneSeparator.BackColor = System.Drawing.Color.Transparent
+        Me.lblStepOneSeparator.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblStepOneSeparator.Location = New System.Drawing.Point(7, 302)
+        Me.lblStepOneSeparator.Name = "lblStepOneSeparator"
+        Me.lblStepOneSeparator.Size = New System.Drawing.Size(373, 13)
+        Me.lblStepOneSeparator.TabIndex = 19
+        Me.lblStepOneSeparator.Text = "--------------------------------------------------------------------------------------------------------------------------"
         '
         'SkinBrowse
         '
@@ -227,16 +227,16 @@ Partial Class SkinInstallerForm
         Me.lblStepTwo.TabIndex = 20
         Me.lblStepTwo.Text = "Step Two >>"
         '
-        'Label6
+        'lblStepTwoSeparator
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label6.Location = New System.Drawing.Point(7, 443)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(373, 13)
-        Me.Label6.TabIndex = 25
-        Me.Label6.Text = "--------------------------------------------------------------------------------------------------------------------------"
+        Me.lblStepTwoSeparator.AutoSize = True
+        Me.lblStepTwoSeparator.BackColor = System.Drawing.Color.Transparent
+        Me.lblStepTwoSeparator.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblStepTwoSeparator.Location = New System.Drawing.Point(7, 443)
+        Me.lblStepTwoSeparator.Name = "lblStepTwoSeparator"
+        Me.lblStepTwoSeparator.Size = New System.Drawing.Size(373, 13)
+        Me.lblStepTwoSeparator.TabIndex = 25
+        Me.lblStepTwoSeparator.Text = "--------------------------------------------------------------------------------------------------------------------------"
         '
         'SkinDialog
         '
@@ -391,13 +391,13 @@ Partial Class SkinInstallerForm
         Me.Controls.Add(Me.View)
         Me.Controls.Add(Me.WeaponName)
         Me.Controls.Add(Me.InstallSkinButton)
-        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.lblStepTwoSeparator)
         Me.Controls.Add(Me.SkinBrowse)
         Me.Controls.Add(Me.SkinLocation)
         Me.Controls.Add(Me.lblLocationSkin)
         Me.Controls.Add(Me.lblStepTwoText)
         Me.Controls.Add(Me.lblStepTwo)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblStepOneSeparator)
         Me.Controls.Add(Me.ModelFolderBrowse)
         Me.Controls.Add(Me.ModelFolderText)
         Me.Controls.Add(Me.CreateModelsFolder)
@@ -405,7 +405,7 @@ Partial Class SkinInstallerForm
         Me.Controls.Add(Me.lblModelFolderExample)
         Me.Controls.Add(Me.lblStepOneText1)
         Me.Controls.Add(Me.lblStepOne)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblIntroSeparator)
         Me.Controls.Add(Me.BottomPicture)
         Me.Controls.Add(Me.lblIntro)
         Me.Controls.Add(Me.Logo)
@@ -423,7 +423,7 @@ Partial Class SkinInstallerForm
     End Sub
     Friend WithEvents lblIntro As System.Windows.Forms.Label
     Friend WithEvents BottomPicture As System.Windows.Forms.PictureBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblIntroSeparator As System.Windows.Forms.Label
     Friend WithEvents ModelFolderBrowse As System.Windows.Forms.Button
     Friend WithEvents ModelFolderText As System.Windows.Forms.TextBox
     Friend WithEvents CreateModelsFolder As System.Windows.Forms.Button
@@ -431,13 +431,13 @@ Partial Class SkinInstallerForm
     Public WithEvents lblModelFolderExample As System.Windows.Forms.Label
     Friend WithEvents lblStepOneText1 As System.Windows.Forms.Label
     Friend WithEvents lblStepOne As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblStepOneSeparator As System.Windows.Forms.Label
     Friend WithEvents SkinBrowse As System.Windows.Forms.Button
     Friend WithEvents SkinLocation As System.Windows.Forms.TextBox
     Friend WithEvents lblLocationSkin As System.Windows.Forms.Label
     Friend WithEvents lblStepTwoText As System.Windows.Forms.Label
     Friend WithEvents lblStepTwo As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblStepTwoSeparator As System.Windows.Forms.Label
     Friend WithEvents ModelFolderDialog As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents SkinDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents InstallSkinButton As System.Windows.Forms.Button

@@ -132,7 +132,7 @@ Public Class SkinInstallerForm
 
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+    Private Sub lblStepTwoSeparator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblStepTwoSeparator.Click
 
     End Sub
 
