@@ -99,15 +99,15 @@ Public Class SkinInstallerForm
         If WeaponName.SelectedItem = "URBAN" Then Weapon = "urban\urban.mdl"
         If WeaponName.SelectedItem = "VIP" Then Weapon = "vip/vip.mdl"
         'Link The View ListBox and add the Prefix
-        If View.SelectedItem = "P - Player" Then WeaponView = "p_"
         ' The prefix is joined straight onto the file name: W - World with AK-47 copies to
         ' ModelFolder\w_ak47.mdl.
+        If View.SelectedItem = "P - Player" Then WeaponView = "p_"
         If View.SelectedItem = "W - World" Then WeaponView = "w_"
         If View.SelectedItem = "V - First Person View" Then WeaponView = "v_"
-        ' AllDialogs shows the Windows progress and overwrite prompts, and DoNothing makes a
-        ' cancel return quietly rather than throw.
         If View.SelectedItem = "PLAYER MODEL" Then WeaponView = "player\"
         'Install the Skin
+        ' AllDialogs shows the Windows progress and overwrite prompts, and DoNothing makes a
+        ' cancel return quietly rather than throw.
         My.Computer.FileSystem.CopyFile(Skin, ModelFolder + "\" + WeaponView + Weapon, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
     End Sub
 
