@@ -97,7 +97,7 @@ Public Class SkinInstallerForm
         If WeaponName.SelectedItem = "SAS" Then Weapon = "sas\sas.mdl"
         If WeaponName.SelectedItem = "TERROR" Then Weapon = "terror\terror.mdl"
         If WeaponName.SelectedItem = "URBAN" Then Weapon = "urban\urban.mdl"
-        If WeaponName.SelectedItem = "VIP" Then Weapon = "vip/vip.mdl"
+        If WeaponName.SelectedItem = "VIP" Then Weapon = "vip\vip.mdl"
         'Link The View ListBox and add the Prefix
         ' The prefix is joined straight onto the file name: W - World with AK-47 copies to
         ' ModelFolder\w_ak47.mdl.
