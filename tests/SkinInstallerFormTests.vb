@@ -76,11 +76,11 @@ Public Class SkinInstallerFormTests
     <Fact>
     Public Sub CreateModelsFolder_AddsModelsToTheLastPickedFolder_AndTitleShowsIt()
         Using form = New StartProbe().CreateMainForm()
-            Dim first = NewFolder()
-            form.ModelFolderDialog.SelectedPath = first
+            Dim folder = NewFolder()
+            form.ModelFolderDialog.SelectedPath = folder
             form.CreateModelsFolder.PerformClick()
-            Assert.Equal(first & "\models", form.ModelFolderText.Text)
-            Assert.Equal(first & "\models", form.Text)
+            Assert.Equal(folder & "\models", form.ModelFolderText.Text)
+            Assert.Equal(folder & "\models", form.Text)
         End Using
     End Sub
 
